@@ -7,14 +7,20 @@ Public Class ProveedoresDataSetTests
         Return ds.Proveedores.AddProveedoresRow(Guid.NewGuid(), cuenta, "Proveedor " & cuenta, "Calle " & cuenta, "011-" & cuenta, "15-" & cuenta, "fax " & cuenta, "Contacto " & cuenta, "30-" & cuenta & "-9", 80, 2, 3, 4, 12.75D + cuenta, "clave" & cuenta, 5, "CBU" & cuenta, 6, "web" & cuenta, "mail" & cuenta, 7, "Nota " & cuenta, cuenta Mod 2 = 0, 8, Alta, Operador, Alta.AddDays(cuenta), Operador, 9)
     End Function
 
-    ' A supplier with the required fields alone, through NewProveedoresRow and AddProveedoresRow(row).
-    Private Shared Function AgregarMinimo(ds As ProveedoresDataSet, nombre As String) As ProveedoresDataSet.ProveedoresRow
+    ' A new row with the required fields alone, not yet added.
+    Private Shared Function NuevoMinimo(ds As ProveedoresDataSet) As ProveedoresDataSet.ProveedoresRow
         Dim row = ds.Proveedores.NewProveedoresRow()
         row.Id = Guid.NewGuid()
-        row.Denominacion = nombre
         row.SucursalAltaId = 1
         row.FechaAlta = Alta
         row.OperadorAltaId = Operador
+        Return row
+    End Function
+
+    ' A supplier with the required fields and a name, through NewProveedoresRow and AddProveedoresRow(row).
+    Private Shared Function AgregarMinimo(ds As ProveedoresDataSet, nombre As String) As ProveedoresDataSet.ProveedoresRow
+        Dim row = NuevoMinimo(ds)
+        row.Denominacion = nombre
         ds.Proveedores.AddProveedoresRow(row)
         Return row
     End Function
@@ -49,11 +55,8 @@ Public Class ProveedoresDataSetTests
     Public Sub RefusesASecondSupplierWithTheSameId()
         Dim ds As New ProveedoresDataSet()
         Dim primero = AgregarCompleto(ds, 1)
-        Dim repetido = ds.Proveedores.NewProveedoresRow()
+        Dim repetido = NuevoMinimo(ds)
         repetido.Id = primero.Id
-        repetido.SucursalAltaId = 1
-        repetido.FechaAlta = Alta
-        repetido.OperadorAltaId = Operador
         Assert.Throws(Of ConstraintException)(Sub() ds.Proveedores.AddProveedoresRow(repetido))
         Assert.Equal(1, ds.Proveedores.Count)
     End Sub
@@ -66,11 +69,7 @@ Public Class ProveedoresDataSetTests
     Public Sub RefusesASupplierWithoutARequiredField(columna As String)
         Dim ds As New ProveedoresDataSet()
         AgregarCompleto(ds, 1)
-        Dim row = ds.Proveedores.NewProveedoresRow()
-        row.Id = Guid.NewGuid()
-        row.SucursalAltaId = 1
-        row.FechaAlta = Alta
-        row.OperadorAltaId = Operador
+        Dim row = NuevoMinimo(ds)
         row(columna) = DBNull.Value
         Assert.Throws(Of NoNullAllowedException)(Sub() ds.Proveedores.AddProveedoresRow(row))
         Assert.Equal(1, ds.Proveedores.Count)
